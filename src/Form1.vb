@@ -285,11 +285,10 @@ Public Class Form1
                         assetCounter += 1
                     Next currentAsset
                     MsgBox("Settings loaded: " & vbNewLine & catCounter.ToString & " categories," & vbNewLine & yearCounter.ToString & " years, " & mediaCounter.ToString & " media types, " & vbNewLine & " and " & assetCounter.ToString & " assets.")
-                    ' If the file has no <media> or no <asset> entries, index 0 does not exist.
-                    ' That throws into the catch, and the invalid-file message appears after the
-                    ' lists have already been replaced.
-                    ComboBoxMedia.SelectedIndex = 0
-                    ComboBoxAssetName.SelectedIndex = 0
+                    ' The first entry is selected only where the file had a <media> or <asset>
+                    ' entry; an empty list has no index 0.
+                    If ComboBoxMedia.Items.Count > 0 Then ComboBoxMedia.SelectedIndex = 0
+                    If ComboBoxAssetName.Items.Count > 0 Then ComboBoxAssetName.SelectedIndex = 0
                 End If
 
             Catch ex As Exception

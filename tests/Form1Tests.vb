@@ -119,6 +119,26 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub LoadSettingsTakesAFileWithNoMediaOrNoAssets()
+        Dialogs.Answer(AddressOf Window.LoadAllDefaultsToolStripMenuItem.PerformClick, DialogResult.Yes)
+        Window.VerboseMedia = False
+        Window.VerboseAssets = False
+        Window.ResetMediaToolStripMenuItem.PerformClick()
+        Dim noMedia = SaveSettings()
+        Window.ResetAssetsToolStripMenuItem.PerformClick()
+        Dim noAssets = SaveSettings()
+        Window.ComboBoxMedia.Items.Add("Mine")
+        For Each file In {noMedia, noAssets}
+            Window.CheckedListCategories.Items.Clear()
+            Dim seen = LoadSettings(file, DialogResult.Yes)
+            Assert.DoesNotContain("Invalid File", seen)
+            Assert.Empty(Window.ComboBoxMedia.Items)
+            Assert.Equal(10, Window.CheckedListCategories.Items.Count)
+        Next
+        Assert.Empty(Window.ComboBoxAssetName.Items)
+    End Sub
+
+    <Fact>
     Public Sub AddAssetButtonCollectsTheFieldsAndEnablesExportAndReport()
         Dialogs.Answer(AddressOf Window.LoadAllDefaultsToolStripMenuItem.PerformClick, DialogResult.Yes)
         Window.ComboBoxAssetName.Text = "Quarterly Report"
