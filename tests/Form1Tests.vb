@@ -4,12 +4,6 @@ Imports System.Xml.Linq
 Public Class Form1Tests
     Inherits MainWindowTest
 
-    Private Function SaveSettings() As String
-        Dim file = IO.Path.Combine(Folder, IO.Path.GetRandomFileName() & ".xml")
-        Dialogs.Answer(AddressOf Window.SaveProgramSettingsToXMLFileToolStripMenuItem.PerformClick, file, DialogResult.OK)
-        Return file
-    End Function
-
     Private Function LoadSettings(ByVal file As String, ByVal answer As DialogResult) As List(Of String)
         Return Dialogs.Answer(AddressOf Window.LoadSettingsToolStripMenuItem.PerformClick, file, answer, DialogResult.OK, DialogResult.OK)
     End Function

@@ -19,9 +19,7 @@ Public Class FormTests
         Assert.True(Window.VerboseCategory)
         Assert.Empty(Dialogs.Answer(AddressOf Window.ResetMediaToolStripMenuItem.PerformClick))
         Assert.Equal("Media Cleared.", Window.LabelStatus.Text)
-        Dim file = IO.Path.Combine(Folder, "settings.xml")
-        Dialogs.Answer(AddressOf Window.SaveProgramSettingsToXMLFileToolStripMenuItem.PerformClick, file, DialogResult.OK)
-        Assert.Contains("<verbose_media>False</verbose_media>", IO.File.ReadAllText(file))
+        Assert.Contains("<verbose_media>False</verbose_media>", IO.File.ReadAllText(SaveSettings()))
     End Sub
 
     <Fact>

@@ -13,6 +13,13 @@ Public MustInherit Class MainWindowTest
         Window.Show()
     End Sub
 
+    ''' <returns>The file that File > Save Settings wrote.</returns>
+    Protected Function SaveSettings() As String
+        Dim file = IO.Path.Combine(Folder, IO.Path.GetRandomFileName() & ".xml")
+        Dialogs.Answer(AddressOf Window.SaveProgramSettingsToXMLFileToolStripMenuItem.PerformClick, file, DialogResult.OK)
+        Return file
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Global.AssetManagementSystem.My.MyProject.Forms.Form1 = Nothing
         IO.Directory.Delete(Folder, True)
