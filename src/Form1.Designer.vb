@@ -119,7 +119,7 @@ Partial Class Form1
         'AddCategoryToolStripMenuItem
         '
         Me.AddCategoryToolStripMenuItem.Name = "AddCategoryToolStripMenuItem"
-        Me.AddCategoryToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
+        Me.AddCategoryToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
         Me.AddCategoryToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
         Me.AddCategoryToolStripMenuItem.Text = "Add Category"
         '

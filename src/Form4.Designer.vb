@@ -35,7 +35,7 @@ Partial Class Form4
             "  Exit closes the program.", _
             "", _
             "Tools menu", _
-            "  Add Asset (Ctrl+A), Add Category (Ctrl+C) and Add Media (Ctrl+M) ask for a name and add it to its list.", _
+            "  Add Asset (Ctrl+A), Add Category (Ctrl+Shift+C) and Add Media (Ctrl+M) ask for a name and add it to its list.", _
             "  Options: Reset Assets, Categories, Media or Years empties that list. Load Default Assets, Categories, Media or Years, and Load All Defaults, replace lists with the program's defaults. Program Options chooses which confirmation messages are shown.", _
             "  Report (Ctrl+R) lists the assets in the collection. It opens once an asset is in the collection.", _
             "", _

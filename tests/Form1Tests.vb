@@ -25,6 +25,11 @@ Public Class Form1Tests
             Assert.Equal({add.Item2}, Dialogs.Answer(AddressOf add.Item1.PerformClick, "Poster"))
             Assert.Equal({"Brochure", "Poster"}, Items(add.Item3))
         Next
+        ' A key pressed in the description box goes up through ProcessCmdKey to the form, whose menu
+        ' shortcuts come before the box's own copy.
+        Dim press = Function(keys As Keys) Dialogs.Answer(Sub() GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Window.TextBoxAssetDescription, {Message.Create(Window.TextBoxAssetDescription.Handle, &H100, New IntPtr(keys And Keys.KeyCode), IntPtr.Zero), keys}))
+        Assert.Empty(press(Keys.Control Or Keys.C))
+        Assert.Equal({"Category Name"}, press(Keys.Control Or Keys.Shift Or Keys.C))
     End Sub
 
     <Fact>
