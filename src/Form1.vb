@@ -52,28 +52,28 @@ Public Class Form1
             'Iterate through Category Items
             currentCategory = CStr(currentItem)
             XMLSettingsFile &= vbTab & "<category>"
-            XMLSettingsFile &= currentCategory
+            XMLSettingsFile &= System.Security.SecurityElement.Escape(currentCategory)
             XMLSettingsFile &= "</category>" & vbNewLine
         Next currentItem
         For Each currentItem In CheckedListYearsUsed.Items
             'Iterate through Year Items
             currentYear = CStr(currentItem)
             XMLSettingsFile &= vbTab & "<year>"
-            XMLSettingsFile &= currentYear
+            XMLSettingsFile &= System.Security.SecurityElement.Escape(currentYear)
             XMLSettingsFile &= "</year>" & vbNewLine
         Next currentItem
         For Each currentItem In ComboBoxAssetName.Items
             'Iterate through Assets
             currentCategory = CStr(currentItem)
             XMLSettingsFile &= vbTab & "<asset>"
-            XMLSettingsFile &= currentCategory
+            XMLSettingsFile &= System.Security.SecurityElement.Escape(currentCategory)
             XMLSettingsFile &= "</asset>" & vbNewLine
         Next currentItem
         For Each currentItem In ComboBoxMedia.Items
             'Iterate through Media Items
             currentMedia = CStr(currentItem)
             XMLSettingsFile &= vbTab & "<media>"
-            XMLSettingsFile &= currentMedia
+            XMLSettingsFile &= System.Security.SecurityElement.Escape(currentMedia)
             XMLSettingsFile &= "</media>" & vbNewLine
         Next currentItem
         XMLSettingsFile &= "</settings>" & vbNewLine
@@ -90,13 +90,13 @@ Public Class Form1
         For Each currentAsset In assetList
             XMLAssetFile &= vbTab & "<asset>"
             XMLAssetFile &= vbNewLine & vbTab & vbTab & "<id>" & currentNumber.ToString & "</id>"
-            XMLAssetFile &= vbNewLine & vbTab & vbTab & "<name>" & currentAsset.GetName & "</name>"
-            XMLAssetFile &= vbNewLine & vbTab & vbTab & "<category>" & currentAsset.GetCategory & "</category>"
-            XMLAssetFile &= vbNewLine & vbTab & vbTab & "<year>" & currentAsset.GetYear & "</year>"
-            XMLAssetFile &= vbNewLine & vbTab & vbTab & "<media>" & currentAsset.GetMedia & "</media>"
+            XMLAssetFile &= vbNewLine & vbTab & vbTab & "<name>" & System.Security.SecurityElement.Escape(currentAsset.GetName) & "</name>"
+            XMLAssetFile &= vbNewLine & vbTab & vbTab & "<category>" & System.Security.SecurityElement.Escape(currentAsset.GetCategory) & "</category>"
+            XMLAssetFile &= vbNewLine & vbTab & vbTab & "<year>" & System.Security.SecurityElement.Escape(currentAsset.GetYear) & "</year>"
+            XMLAssetFile &= vbNewLine & vbTab & vbTab & "<media>" & System.Security.SecurityElement.Escape(currentAsset.GetMedia) & "</media>"
             ' The description comes from a multiline text box, so it may span several lines inside
             ' <description>.
-            XMLAssetFile &= vbNewLine & vbTab & vbTab & "<description>" & currentAsset.GetDescription & "</description>" & vbNewLine & vbTab & "</asset>" & vbNewLine
+            XMLAssetFile &= vbNewLine & vbTab & vbTab & "<description>" & System.Security.SecurityElement.Escape(currentAsset.GetDescription) & "</description>" & vbNewLine & vbTab & "</asset>" & vbNewLine
             currentNumber += 1
         Next currentAsset
         XMLAssetFile &= "</asset_collection>" & vbNewLine

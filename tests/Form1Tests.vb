@@ -92,6 +92,10 @@ Public Class Form1Tests
     Public Sub LoadSettingsRestoresASavedFileAndRejectsOthers()
         Dialogs.Answer(AddressOf Window.LoadAllDefaultsToolStripMenuItem.PerformClick, DialogResult.Yes)
         Window.VerboseMedia = False
+        Dim lists = {CType(Window.ComboBoxAssetName.Items, IList), Window.CheckedListCategories.Items, Window.CheckedListYearsUsed.Items, Window.ComboBoxMedia.Items}
+        For Each list In lists
+            list.Add("R&D <1>")
+        Next
         Dim file = SaveSettings()
         Window.VerboseMedia = True
         Window.ComboBoxAssetName.Items.Clear()
@@ -106,10 +110,10 @@ Public Class Form1Tests
         Assert.Equal(3, seen.Count)
         Assert.DoesNotContain("Invalid File", seen)
         Assert.False(Window.VerboseMedia)
-        Assert.Equal(Window.defaultAssets, Items(Window.ComboBoxAssetName.Items))
-        Assert.Equal(Window.defaultCategories, Items(Window.CheckedListCategories.Items))
-        Assert.Equal(Window.defaultYears, Items(Window.CheckedListYearsUsed.Items))
-        Assert.Equal(Window.defaultMedia, Items(Window.ComboBoxMedia.Items))
+        Assert.Equal(Window.defaultAssets.Append("R&D <1>"), Items(Window.ComboBoxAssetName.Items))
+        Assert.Equal(Window.defaultCategories.Append("R&D <1>"), Items(Window.CheckedListCategories.Items))
+        Assert.Equal(Window.defaultYears.Append("R&D <1>"), Items(Window.CheckedListYearsUsed.Items))
+        Assert.Equal(Window.defaultMedia.Append("R&D <1>"), Items(Window.ComboBoxMedia.Items))
         Assert.Equal("Asset 1", Window.ComboBoxAssetName.Text)
 
         Dim notSettings = IO.Path.Combine(Folder, "notes.xml")
@@ -164,15 +168,15 @@ Public Class Form1Tests
         Window.ComboBoxAssetName.Text = "Brochure"
         Window.ComboBoxMedia.Text = "PDF"
         Window.ButtonAddAsset.PerformClick()
-        Window.ComboBoxAssetName.Text = "Poster"
-        Window.TextBoxAssetDescription.Text = "A1 size"
+        Window.ComboBoxAssetName.Text = "Poster & Flyer"
+        Window.TextBoxAssetDescription.Text = "<A1> size"
         Window.ButtonAddAsset.PerformClick()
         Dim file = IO.Path.Combine(Folder, "assets.xml")
         Dialogs.Answer(AddressOf Window.ButtonFinished.PerformClick, file)
         Assert.Equal("2 Assets Saved to XML File.", Window.LabelStatus.Text)
         Dim assets = XElement.Load(file)...<asset>.ToArray()
         Assert.Equal({"1", "Brochure", "PDF", ""}, {assets(0).<id>.Value, assets(0).<name>.Value, assets(0).<media>.Value, assets(0).<description>.Value})
-        Assert.Equal({"2", "Poster", "PDF", "A1 size"}, {assets(1).<id>.Value, assets(1).<name>.Value, assets(1).<media>.Value, assets(1).<description>.Value})
+        Assert.Equal({"2", "Poster & Flyer", "PDF", "<A1> size"}, {assets(1).<id>.Value, assets(1).<name>.Value, assets(1).<media>.Value, assets(1).<description>.Value})
     End Sub
 
     <Fact>
