@@ -153,8 +153,9 @@ Public Class Form1
 
     Private Sub AddAssetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddAssetToolStripMenuItem.Click
         Dim assetName As String
-        ' A cancelled prompt returns an empty string, which is added like any other name.
+        ' A cancelled prompt returns an empty string, and then nothing is added.
         assetName = InputBox("Enter a Name for the Asset", "Asset Name")
+        If assetName = "" Then Exit Sub
         ComboBoxAssetName.Items.Add(assetName)
         ' SelectedText replaces the highlighted text in the edit area. It does not change
         ' SelectedIndex.
@@ -166,6 +167,7 @@ Public Class Form1
     Private Sub AddCategoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddCategoryToolStripMenuItem.Click
         Dim categoryName As String
         categoryName = InputBox("Enter a Name for the Category", "Category Name")
+        If categoryName = "" Then Exit Sub
         CheckedListCategories.Items.Add(categoryName)
         If VerboseCategory = True Then MsgBox("Category '" & categoryName & "' added.")
         LabelStatus.Text = "Category Added."
@@ -174,6 +176,7 @@ Public Class Form1
     Private Sub AddMediaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddMediaToolStripMenuItem.Click
         Dim mediaName As String
         mediaName = InputBox("Enter a Name for the Media", "Media Name")
+        If mediaName = "" Then Exit Sub
         ComboBoxMedia.Items.Add(mediaName)
         ComboBoxMedia.SelectedText = mediaName
         If VerboseMedia = True Then MsgBox("Media '" & mediaName & "' added.")
