@@ -45,35 +45,28 @@ Public Class Form1
         XMLSettingsFile &= VerboseAssets.ToString()
         XMLSettingsFile &= "</verbose_asset>" & vbNewLine
         Dim currentItem As String
-        Dim currentCategory As String
-        Dim currentYear As String
-        Dim currentMedia As String
         For Each currentItem In CheckedListCategories.Items
             'Iterate through Category Items
-            currentCategory = CStr(currentItem)
             XMLSettingsFile &= vbTab & "<category>"
-            XMLSettingsFile &= System.Security.SecurityElement.Escape(currentCategory)
+            XMLSettingsFile &= System.Security.SecurityElement.Escape(currentItem)
             XMLSettingsFile &= "</category>" & vbNewLine
         Next currentItem
         For Each currentItem In CheckedListYearsUsed.Items
             'Iterate through Year Items
-            currentYear = CStr(currentItem)
             XMLSettingsFile &= vbTab & "<year>"
-            XMLSettingsFile &= System.Security.SecurityElement.Escape(currentYear)
+            XMLSettingsFile &= System.Security.SecurityElement.Escape(currentItem)
             XMLSettingsFile &= "</year>" & vbNewLine
         Next currentItem
         For Each currentItem In ComboBoxAssetName.Items
             'Iterate through Assets
-            currentCategory = CStr(currentItem)
             XMLSettingsFile &= vbTab & "<asset>"
-            XMLSettingsFile &= System.Security.SecurityElement.Escape(currentCategory)
+            XMLSettingsFile &= System.Security.SecurityElement.Escape(currentItem)
             XMLSettingsFile &= "</asset>" & vbNewLine
         Next currentItem
         For Each currentItem In ComboBoxMedia.Items
             'Iterate through Media Items
-            currentMedia = CStr(currentItem)
             XMLSettingsFile &= vbTab & "<media>"
-            XMLSettingsFile &= System.Security.SecurityElement.Escape(currentMedia)
+            XMLSettingsFile &= System.Security.SecurityElement.Escape(currentItem)
             XMLSettingsFile &= "</media>" & vbNewLine
         Next currentItem
         XMLSettingsFile &= "</settings>" & vbNewLine
