@@ -263,21 +263,21 @@ Public Class Form1
                     ' Each XElement is converted to its text value. Descendant search finds
                     ' matching tags at any depth.
                     For Each currentCategory In nSettingsFile...<category>
-                        CheckedListCategories.Items.Add(CStr(currentCategory))
+                        CheckedListCategories.Items.Add(currentCategory)
                         catCounter += 1
                     Next currentCategory
                     For Each currentYears In nSettingsFile...<year>
-                        CheckedListYearsUsed.Items.Add(CStr(currentYears))
+                        CheckedListYearsUsed.Items.Add(currentYears)
                         yearCounter += 1
                     Next currentYears
                     ' Media is read before assets, unlike the write order. Each tag is a separate
                     ' query, so the order does not matter.
                     For Each currentMedia In nSettingsFile...<media>
-                        ComboBoxMedia.Items.Add(CStr(currentMedia))
+                        ComboBoxMedia.Items.Add(currentMedia)
                         mediaCounter += 1
                     Next currentMedia
                     For Each currentAsset In nSettingsFile...<asset>
-                        ComboBoxAssetName.Items.Add(CStr(currentAsset))
+                        ComboBoxAssetName.Items.Add(currentAsset)
                         assetCounter += 1
                     Next currentAsset
                     MsgBox("Settings loaded: " & vbNewLine & catCounter.ToString & " categories," & vbNewLine & yearCounter.ToString & " years, " & mediaCounter.ToString & " media types, " & vbNewLine & " and " & assetCounter.ToString & " assets.")
