@@ -415,7 +415,7 @@ Public Class Form1
         Else
             tempString = ComboBoxAssetName.Text
         End If
-        LabelStatus.Text = "Asset " & Chr(34) & tempString & Chr(34) & " added to XML database."
+        LabelStatus.Text = "Asset " & ControlChars.Quote & tempString & ControlChars.Quote & " added to XML database."
         assetList.Add(ComplexAssetAdd)
         totalAssetNumber += 1
         TextBoxTotalAssets.Text = totalAssetNumber.ToString()
